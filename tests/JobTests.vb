@@ -31,8 +31,6 @@ Public Class JobTests
         Find(Of Button)(welcome, "Button3").PerformClick()
         Dim mainMenu = Shown(Of Form1)()
         Assert.True(mainMenu.Visible)
-        mainMenu.Close()
-        welcome.Close()
     End Sub
 
     <Fact>
@@ -54,7 +52,6 @@ Public Class JobTests
             Assert.True(window.Count = 1 AndAlso window(0).Visible, category.Key & " did not show " & category.Value.Name)
             window(0).Close()
         Next
-        mainMenu.Close()
     End Sub
 
     ''' <summary>
@@ -97,8 +94,6 @@ Public Class JobTests
         Dim text = Find(Of Label)(contact, "Label1").Text
         Assert.Contains("https://www.instagram.com/musicstudio.example", text)
         Assert.Contains("info@musicstudio.example", text)
-        contact.Close()
-        mainMenu.Close()
     End Sub
 
     <Fact>
@@ -108,8 +103,6 @@ Public Class JobTests
         Find(Of Button)(mainMenu, "Button7").PerformClick()
         Dim update = Shown(Of Form10)()
         Assert.Contains("version 01.2026 Pro", Find(Of Label)(update, "Label1").Text)
-        update.Close()
-        mainMenu.Close()
     End Sub
 
     <Fact>
@@ -120,8 +113,6 @@ Public Class JobTests
         Dim send = Shown(Of Form101)()
         Assert.False(Find(Of TextBox)(send, "TextBox1").Multiline)
         Assert.True(Find(Of TextBox)(send, "TextBox2").Multiline)
-        send.Close()
-        mainMenu.Close()
     End Sub
 
     <Fact>
