@@ -194,7 +194,7 @@ Partial Class Form16
         '
         Me.ANIToolStripMenuItem.Name = "ANIToolStripMenuItem"
         Me.ANIToolStripMenuItem.Size = New System.Drawing.Size(248, 22)
-        Me.ANIToolStripMenuItem.Text = "BiR CENNETiR BU DÜNYA"
+        Me.ANIToolStripMenuItem.Text = "ANI"
         '
         'ANKARARÜZGARIToolStripMenuItem
         '

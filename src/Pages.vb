@@ -1768,7 +1768,7 @@ End Class
 Public Class menu255
     Inherits LyricsPage
     Public Sub New()
-        MyBase.New("BiR CENNETiR BU DÜNYA")
+        MyBase.New("ANI")
     End Sub
 End Class
 
