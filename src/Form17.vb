@@ -30,54 +30,54 @@ Public Class Form17
     ''' Each song item maps to one page form passed to switchPanel, numbered in the menu's order.
     ''' </summary>
     Private Sub ARGUVANLIMToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles ARGUVANLIMToolStripMenuItem.Click
-        switchPanel(Menu272)
+        switchPanel(menu272)
     End Sub
 
     Private Sub AYRILIKOLMASAYDIToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles AYRILIKOLMASAYDIToolStripMenuItem.Click
-        switchPanel(Menu273)
+        switchPanel(menu273)
     End Sub
 
     Private Sub BiRAYDOToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles BiRAYDOToolStripMenuItem.Click
-        switchPanel(Menu274)
+        switchPanel(menu274)
     End Sub
 
     Private Sub IŞTEGiDiYORUMToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles IŞTEGiDiYORUMToolStripMenuItem.Click
-        switchPanel(Menu275)
+        switchPanel(menu275)
     End Sub
 
     Private Sub DAMÜSTÜNDEToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles DAMÜSTÜNDEToolStripMenuItem.Click
-        switchPanel(Menu276)
+        switchPanel(menu276)
     End Sub
 
     Private Sub DERDiMEDERMANSINDAĞLARToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles DERDiMEDERMANSINDAĞLARToolStripMenuItem.Click
-        switchPanel(Menu277)
+        switchPanel(menu277)
     End Sub
 
     Private Sub DOSTUMDOSTUMToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles DOSTUMDOSTUMToolStripMenuItem.Click
-        switchPanel(Menu278)
+        switchPanel(menu278)
     End Sub
 
     Private Sub EŞARBINIYANBAToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles EŞARBINIYANBAToolStripMenuItem.Click
-        switchPanel(Menu279)
+        switchPanel(menu279)
     End Sub
 
     Private Sub GÜLÜMToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles GÜLÜMToolStripMenuItem.Click
-        switchPanel(Menu280)
+        switchPanel(menu280)
     End Sub
 
     Private Sub ISIRGANToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles ISIRGANToolStripMenuItem.Click
-        switchPanel(Menu281)
+        switchPanel(menu281)
     End Sub
 
     Private Sub KARATRENToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles KARATRENToolStripMenuItem.Click
-        switchPanel(Menu282)
+        switchPanel(menu282)
     End Sub
 
     Private Sub KOZANOĞLUToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles KOZANOĞLUToolStripMenuItem.Click
-        switchPanel(Menu283)
+        switchPanel(menu283)
     End Sub
 
     Private Sub NEAĞLARSINBENiMToolStripMenuItem_Click(sender As Object, e As EventArgs)
-        switchPanel(Menu284)
+        switchPanel(menu284)
     End Sub
 End Class
