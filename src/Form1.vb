@@ -58,9 +58,8 @@ Public Class Form1
     End Sub
 
     ''' <summary>
-    ''' The list holds one item at index 0. The first selection moves SelectedIndex from -1 to 0 and
-    ''' fires this handler. Later clicks on the same item leave the index at 0, so they raise no
-    ''' further event.
+    ''' The list holds one item at index 0. Every click on it raises this handler, the first and the
+    ''' later ones alike, so a click after the window was closed opens it again.
     ''' </summary>
     Private Sub CheckedListBox1_SelectedIndexChanged_1(sender As System.Object, e As System.EventArgs) Handles CheckedListBox1.SelectedIndexChanged
         Form2.Show()
