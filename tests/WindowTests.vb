@@ -1,10 +1,10 @@
 <Assembly: CollectionBehavior(DisableTestParallelization:=True)>
 
 ''' <summary>
-''' One test a job, through the program's own forms and handlers: controls are reached by name and
-''' clicked or selected as a user would.
+''' The program's windows, driven through their own forms and handlers: controls are reached by
+''' name and clicked or selected as a user would.
 ''' </summary>
-Public Class JobTests
+Public Class WindowTests
     Implements IDisposable
 
     ''' <summary>
